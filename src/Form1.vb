@@ -17,9 +17,9 @@ Public Class Form1
 
     Private Sub btnSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubmit.Click
         Dim Answer As Double
-        Answer = CDbl(txtAnswer.Text)
+        If IsNumeric(txtAnswer.Text) Then Answer = CDbl(txtAnswer.Text) Else Answer = Double.NaN
         ' Both bounds are exclusive, so an answer equal to either displayed end counts as
-        ' incorrect.
+        ' incorrect; so does one that is no number, as NaN lies in no range.
         If Answer > randNum1 And Answer < randNum2 Then
             MessageBox.Show("You are correct!", "You are correct!")
         Else

@@ -52,6 +52,7 @@ Public Class Form1Tests
             Assert.Equal("You are correct!", Submit(window, CStr((range(0) + range(1)) / 2)))
             Assert.Equal("You are incorrect...", Submit(window, CStr(range(0) - 1)))
             Assert.Equal("You are incorrect...", Submit(window, CStr(range(1) + 1)))
+            Assert.Equal("You are incorrect...", Submit(window, ""))
         End Using
     End Sub
 
