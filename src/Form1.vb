@@ -4,7 +4,7 @@ Public Class Form1
     Dim randNum2 As Single
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        btnNewRange.PerformClick()
+        btnNewRange_Click(btnNewRange, e)
     End Sub
 
     Private Sub btnNewRange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewRange.Click
