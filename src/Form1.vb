@@ -4,6 +4,7 @@ Public Class Form1
     Dim randNum2 As Single
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Randomize()
         btnNewRange_Click(btnNewRange, e)
     End Sub
 
